@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class FtpSettingForm
 
-    Private Sub FtpSettingForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub FtpSettingForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         My.Settings.Save()
     End Sub
 

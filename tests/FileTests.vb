@@ -22,11 +22,12 @@ Public Class FileTests
 
     <Fact>
     Public Sub MissingFileOrFileWithoutExtensionIsNotLoaded()
+        Dim Loaded As String = UI.WriteFile("loaded.htm", "loaded")
         Dim Plain As String = UI.WriteFile("plain", "no extension")
         UI.Run(Sub()
-                   My.Forms.MainForm.SetNewFile(UI.WriteFile("loaded.htm", "loaded"))
+                   My.Forms.MainForm.SetNewFile(Loaded)
                    My.Forms.MainForm.SetNewFile(Plain & ".missing")
-                   Assert.Equal(UI.WriteFile("loaded.htm", "loaded"), My.Forms.MainForm.ToolStripStatusLabel.Text)
+                   Assert.Equal(Loaded, My.Forms.MainForm.ToolStripStatusLabel.Text)
                    My.Forms.MainForm.SetNewFile(Plain)
                    Assert.Equal(Plain, My.Forms.MainForm.ToolStripStatusLabel.Text)
                    Assert.Equal("loaded", UI.Child(Of EditForm).EditTextBox.Text)
